@@ -49,6 +49,67 @@ Partial Class fenetre1
         temps_actualisation.Stop()
     End Sub
 
+    'PARAMÈTRES ENREGISTRÉS, RELUS AU CHARGEMENT
+    Private Sub fenetre1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ToolStrip1.Visible = My.Settings.ToolStrip1_Visible
+        BarreDoutilsToolStripMenuItem.Checked = My.Settings.ToolStrip1_Visible
+        heure.Visible = My.Settings.heure_Visible
+        heure_picture.Visible = My.Settings.heure_picture_Visible
+        HorlogeToolStripMenuItem.Checked = My.Settings.heure_Visible
+        TabControl1.SelectedIndex = My.Settings.TabControl1_SelectedIndex
+        Timer2.Interval = My.Settings.Interval_Timer
+        Timer2.Enabled = My.Settings.Timer2_Enabled
+        If My.Settings.audio_play Then My.Computer.Audio.Play(My.Resources.Logon, AudioPlayMode.Background)
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        heure.Text = Format(Now, "HH:mm:ss")
+    End Sub
+
+    'RÉACTUALISATION DE TOUTES LES CARTES
+    Private Sub Reactualiser()
+        For Each navigateur As WebBrowser In New WebBrowser() {WebBrowser1, WebBrowser2, WebBrowser3, WebBrowser4, WebBrowser5, WebBrowser6, WebBrowser7, WebBrowser8, WebBrowser9, WebBrowser10, WebBrowser11, WebBrowser12, WebBrowser13}
+            navigateur.Refresh()
+        Next
+        For Each carte As PictureBox In New PictureBox() {cartemeteo_accueil, PictureBox26, PictureBox27, Webbrowser_image_1, Webbrowser_image_2, Webbrowser_image_3}
+            carte.LoadAsync()
+        Next
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Reactualiser()
+        miseajour_auto.Visible = True
+        Label2.Text = "Mise à jour"
+        If My.Settings.notification_reactualisation Then My.Computer.Audio.Play(My.Resources.Notify, AudioPlayMode.Background)
+        temps_actualisation.Start()
+    End Sub
+
+    Private Sub RéatualiserToutesLesPagesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RéatualiserToutesLesPagesToolStripMenuItem.Click, ToolStripButton1.Click
+        Reactualiser()
+        miseajour_manuel.Visible = True
+        Label1.Text = "Réactualisé"
+        temps_actualisation.Start()
+    End Sub
+
+    Private Sub AccueilToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccueilToolStripMenuItem.Click, ToolStripButton6.Click
+        TabControl1.SelectedIndex = 0
+    End Sub
+
+    'RACCOURCIS DE L'ACCUEIL, DANS L'ORDRE DES ONGLETS
+    Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox15.Click, PictureBox16.Click, PictureBox17.Click, PictureBox19.Click, PictureBox18.Click, PictureBox22.Click, PictureBox21.Click, PictureBox20.Click
+        TabControl1.SelectedIndex = Array.IndexOf(New PictureBox() {PictureBox15, PictureBox16, PictureBox17, PictureBox19, PictureBox18, PictureBox22, PictureBox21, PictureBox20}, sender) + 1
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        InformationsDaffichagesToolStripMenuItem.Checked = False
+        InformationsDaffichagesToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    Private Sub QuitterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitterToolStripMenuItem.Click
+        If My.Settings.audio_play Then My.Computer.Audio.Play(My.Resources.logoff, AudioPlayMode.WaitToComplete)
+        Application.Exit()
+    End Sub
+
     Private Sub OptionsAvancéesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsAvancéesToolStripMenuItem.Click
         Options.Show()
     End Sub

@@ -17,7 +17,7 @@ Public MustInherit Class Scenario
         IO.Directory.CreateDirectory(Dossier)
         GalreVia.My.Settings.Reset()
         Connecte(True)
-        Environment.SetEnvironmentVariable("GALREVIA_SON", IO.Path.Combine(Dossier, "son.raw"))
+        Son("son")
         Environment.SetEnvironmentVariable("GALREVIA_JOURNAL", IO.Path.Combine(Dossier, "programmes.log"))
         AddHandler Application.ThreadException, AddressOf Retenir
         Dim repondeur As New Timer With {.Interval = 100}
@@ -42,6 +42,24 @@ Public MustInherit Class Scenario
         Dim table = IO.Path.Combine(Dossier, "route")
         IO.File.WriteAllText(table, "Iface" & vbTab & "Destination" & vbLf & If(oui, "eth0" & vbTab & "00000000" & vbLf, ""))
         Environment.SetEnvironmentVariable("WININET_ROUTE_TABLE", table)
+    End Sub
+
+    ''' <summary>Clicks a control that has no PerformClick (a PictureBox), as the mouse would.</summary>
+    Protected Shared Sub Cliquer(ByVal controle As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Where the sound card stand-in writes what is played from now on.</summary>
+    Protected Function Son(ByVal nom As String) As String
+        Dim fichier = IO.Path.Combine(Dossier, nom & ".raw")
+        Environment.SetEnvironmentVariable("GALREVIA_SON", fichier)
+        Return fichier
+    End Function
+
+    ''' <summary>Runs the message loop for a while, so that what should not happen has had the time to.</summary>
+    Protected Sub Patienter(ByVal millisecondes As Integer)
+        Dim fin = Now.AddMilliseconds(millisecondes)
+        Attendre(Function() Now > fin)
     End Sub
 
     ''' <summary>Runs the action once, at a tick of whichever message loop the thread is in, a modal one included.</summary>
