@@ -110,6 +110,36 @@ Partial Class fenetre1
         Application.Exit()
     End Sub
 
+    'OUTILS
+    Private Sub TéléchargerLaVersionPocketPCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TéléchargerLaVersionPocketPCToolStripMenuItem.Click
+        Pocket_pc.ShowDialog()
+    End Sub
+
+    Private Sub TesterVotreConnexionInternetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TesterVotreConnexionInternetToolStripMenuItem.Click
+        Dim internet_access As Long = 0 'Contrôle internet
+        If (InternetGetConnectedState(internet_access, 0) = 0) Then
+            MsgBox("Votre ordinateur n'est pas connecté à Internet." & vbCrLf & "Vérifiez votre connexion internet.", vbCritical, "Test de la connexion internet")
+        Else
+            MsgBox("Votre ordinateur est connecté à Internet.", vbInformation, "Test de la connexion internet")
+        End If
+    End Sub
+
+    Private Sub RechercherLesMisesÀJourDisponiblesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechercherLesMisesÀJourDisponiblesToolStripMenuItem.Click
+        Dim client As New System.Net.WebClient
+        client.Headers.Add(System.Net.HttpRequestHeader.UserAgent, USER_AGENT)
+        client.Headers.Add(System.Net.HttpRequestHeader.Accept, ACCEPT)
+        Try
+            Dim derniere_version As New Version(client.DownloadString(My.Settings.url_mise_a_jour).Trim())
+            If derniere_version > My.Application.Info.Version Then
+                MsgBox("Une nouvelle version (" & derniere_version.ToString() & ") est disponible sur notre site web.", vbInformation, "Recherche des mises à jour")
+            Else
+                MsgBox("Vous disposez de la dernière version.", vbInformation, "Recherche des mises à jour")
+            End If
+        Catch ex As System.Net.WebException
+            MsgBox("Le serveur des mises à jour n'a pu être joint." & vbCrLf & ex.Message, vbCritical, "Erreur lors de la recherche des mises à jour")
+        End Try
+    End Sub
+
     Private Sub OptionsAvancéesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsAvancéesToolStripMenuItem.Click
         Options.Show()
     End Sub

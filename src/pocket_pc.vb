@@ -28,7 +28,7 @@ Public Class Pocket_pc
         MsgBox("Vous êtes sur le point de télécharger ZENRETIX Surveillance météorologique pour Pocket PC" & vbCrLf & "L'Active'Sync 4.5 de Windows XP ou le gestionnaire d'appareil mobile de Windows Vista seront nécessaires pour envoyer le programme sur votre Pocket PC. L'installation de ZENRETIX Surveillance météorologique mobile ne pourra être exécutée depuis le PC.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Avertissement avant le téléchargement")
         ProgressBar1.Value = 0
         Label3.Text = "Démarrage du téléchargement..."
-        Client.DownloadFileAsync(New System.Uri("https://downloads.example/telechargements/Pocket_pc.cab"), enregistrer.Text)
+        Client.DownloadFileAsync(New System.Uri(My.Settings.url_pocket_pc), enregistrer.Text)
     End Sub
 
     Private Sub Client_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles Client.DownloadFileCompleted

@@ -108,7 +108,7 @@ Public MustInherit Class Scenario
         End If
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
         For Each minuterie In minuteries
             minuterie.Dispose()
         Next

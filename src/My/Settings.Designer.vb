@@ -211,6 +211,30 @@ Namespace My
                 Me("afficher_infosbulles") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://downloads.example/telechargements/Pocket_pc.cab")>  _
+        Public Property url_pocket_pc() As String
+            Get
+                Return CType(Me("url_pocket_pc"),String)
+            End Get
+            Set
+                Me("url_pocket_pc") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.editeur.example/synchronisation_versions3/version.txt")>  _
+        Public Property url_mise_a_jour() As String
+            Get
+                Return CType(Me("url_mise_a_jour"),String)
+            End Get
+            Set
+                Me("url_mise_a_jour") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
