@@ -140,6 +140,60 @@ Partial Class fenetre1
         End Try
     End Sub
 
+    'ALERTER, AIDE ET LIENS: PROGRAMMES PAR DÉFAUT DE WINDOWS
+    Private Sub DepuisLaMessagerieParDéfautToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DepuisLaMessagerieParDéfautToolStripMenuItem.Click, ToolStripButton2.Click
+        Process.Start("explorer.exe", "mailto:?subject=" & Uri.EscapeDataString("Alerte météorologique"))
+    End Sub
+
+    Private Sub DepuisHotmailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DepuisHotmailToolStripMenuItem.Click
+        Process.Start("explorer.exe", "http://www.hotmail.com")
+    End Sub
+
+    Private Sub DepuisOutlookToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DepuisOutlookToolStripMenuItem.Click
+        Process.Start("outlook.exe", "/c ipm.note")
+    End Sub
+
+    Private Sub DepuisWindowsLiveMailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DepuisWindowsLiveMailToolStripMenuItem.Click
+        Process.Start("wlmail.exe")
+    End Sub
+
+    Private Sub EditerUnRapportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditerUnRapportToolStripMenuItem.Click, ToolStripButton3.Click
+        Process.Start("notepad.exe")
+    End Sub
+
+    Private Sub ReporterUnBugToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReporterUnBugToolStripMenuItem1.Click, ToolStripButton5.Click
+        Process.Start("explorer.exe", "mailto:bug@editeur.example?subject=" & Uri.EscapeDataString("Bug " & My.Application.Info.ProductName & " " & My.Application.Info.Version.ToString(2)))
+    End Sub
+
+    Private Sub ConsulterLaideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConsulterLaideToolStripMenuItem.Click, ToolStripButton4.Click
+        Process.Start("explorer.exe", "http://www.editeur.example/aide/")
+    End Sub
+
+    Private Sub ConsulterNotreSiteWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConsulterNotreSiteWebToolStripMenuItem.Click, pubs_accueil.Click, PictureBox24.Click, PictureBox28.Click
+        Process.Start("explorer.exe", "http://www.editeur.example/")
+    End Sub
+
+    Private Sub PictureBox23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox23.Click, PictureBox6.Click
+        Process.Start("explorer.exe", "http://www.meteoconsult.fr")
+    End Sub
+
+    'AVIS SUR LE LOGICIEL
+    Private Sub envoyer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles envoyer.Click
+        If avis.Text = "" Then
+            MsgBox("Aucun avis n'a été écrit." & vbCrLf & "Écrivez votre avis avant de l'envoyer.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Erreur lors de l'envoi de votre avis")
+            avis.BackColor = Color.FromArgb(255, 102, 102)
+            Return
+        End If
+        Process.Start("explorer.exe", "mailto:avis@editeur.example?subject=" & Uri.EscapeDataString("Avis sur " & My.Application.Info.ProductName) & "&body=" & Uri.EscapeDataString(avis.Text & vbCrLf & vbCrLf & "De: " & votreadressemail.Text))
+    End Sub
+
+    Private Sub rétablir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rétablir.Click
+        avis.Text = ""
+        votreadressemail.Text = ""
+        avis.BackColor = SystemColors.Window
+        votreadressemail.BackColor = SystemColors.Window
+    End Sub
+
     Private Sub OptionsAvancéesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsAvancéesToolStripMenuItem.Click
         Options.Show()
     End Sub
