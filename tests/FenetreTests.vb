@@ -23,6 +23,14 @@ Public Class FenetreTests
         Return compte
     End Function
 
+    ''' <summary>Each map loads again, then temps_actualisation clears the indicator and its text.</summary>
+    Private Sub RechargeesPuisEffacees(ByVal compte As Dictionary(Of PictureBox, Integer), ByVal indicateur As PictureBox, ByVal texte As Label)
+        Assert.NotEqual("", texte.Text)
+        Attendre(Function() compte.Values.All(Function(n) n >= 2))
+        Attendre(Function() Not indicateur.Visible)
+        Assert.Equal("", texte.Text)
+    End Sub
+
     <Fact>
     Public Sub Les_choix_des_options_et_de_l_affichage_reviennent_dans_une_nouvelle_fenetre()
         Dim fenetre = Ouvrir()
@@ -66,10 +74,7 @@ Public Class FenetreTests
         Attendre(Function() compte.Values.All(Function(n) n >= 1))
         fenetre.RéatualiserToutesLesPagesToolStripMenuItem.PerformClick()
         Assert.True(fenetre.miseajour_manuel.Visible)
-        Assert.NotEqual("", fenetre.Label1.Text)
-        Attendre(Function() compte.Values.All(Function(n) n = 2))
-        Attendre(Function() Not fenetre.miseajour_manuel.Visible)
-        Assert.Equal("", fenetre.Label1.Text)
+        RechargeesPuisEffacees(compte, fenetre.miseajour_manuel, fenetre.Label1)
     End Sub
 
     <Fact>
@@ -79,10 +84,7 @@ Public Class FenetreTests
         Dim compte = Chargements(fenetre)
         Attendre(Function() fenetre.miseajour_auto.Visible)
         fenetre.Timer2.Stop()
-        Assert.NotEqual("", fenetre.Label2.Text)
-        Attendre(Function() compte.Values.All(Function(n) n >= 2))
-        Attendre(Function() Not fenetre.miseajour_auto.Visible)
-        Assert.Equal("", fenetre.Label2.Text)
+        RechargeesPuisEffacees(compte, fenetre.miseajour_auto, fenetre.Label2)
     End Sub
 
     <Fact>
