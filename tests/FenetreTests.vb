@@ -17,7 +17,7 @@ Public Class FenetreTests
     ''' <summary>Counts the LoadCompleted events of each picture map.</summary>
     Private Shared Function Chargements(ByVal fenetre As fenetre1) As Dictionary(Of PictureBox, Integer)
         Dim compte = Cartes(fenetre).ToDictionary(Function(carte) carte, Function(carte) 0)
-        For Each carte In Cartes(fenetre)
+        For Each carte In compte.Keys
             AddHandler carte.LoadCompleted, Sub(sender, e) compte(sender) += 1
         Next
         Return compte
