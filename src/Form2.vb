@@ -1,11 +1,11 @@
 Public Class Form2
 
-    Private Declare Function InternetGetConnectedState Lib "wininet.dll" (ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Long
+    Private Declare Function InternetGetConnectedState Lib "wininet.dll" (ByRef lpdwFlags As Integer, ByVal dwReserved As Integer) As Integer
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startapplication.Click
         info_chargement.Text = "Chargement en cours" & vbCrLf & "Patientez..."
         'Contrôle internet avant d'essayer un chargement de l'application
-        Dim internet_access As Long = 0 'Contrôle internet
+        Dim internet_access As Integer = 0 'Contrôle internet
         ' A zero return means no connection. The whole application then exits instead of returning
         ' to the start screen.
         If (InternetGetConnectedState(internet_access, 0) = 0) Then
@@ -27,7 +27,7 @@ Public Class Form2
     End Sub
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim internet_access As Long = 0 'Contrôle internet
+        Dim internet_access As Integer = 0 'Contrôle internet
         ' Here the check only warns: both branches show the form, so the user can connect and
         ' retry with the start button.
         If (InternetGetConnectedState(internet_access, 0) = 0) Then

@@ -116,7 +116,7 @@ Partial Class fenetre1
     End Sub
 
     Private Sub TesterVotreConnexionInternetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TesterVotreConnexionInternetToolStripMenuItem.Click
-        Dim internet_access As Long = 0 'Contrôle internet
+        Dim internet_access As Integer = 0 'Contrôle internet
         If (InternetGetConnectedState(internet_access, 0) = 0) Then
             MsgBox("Votre ordinateur n'est pas connecté à Internet." & vbCrLf & "Vérifiez votre connexion internet.", vbCritical, "Test de la connexion internet")
         Else

@@ -114,7 +114,7 @@ Partial Public Class fenetre1
     ''' lpdwFlags. The second argument is reserved and is passed as zero. A zero result only means
     ''' no connection is configured; it does not prove any given site is reachable.
     ''' </summary>
-    Private Declare Function InternetGetConnectedState Lib "wininet.dll" (ByRef lpdwFlags As Long, ByVal dwReserved As Long) As Long
+    Private Declare Function InternetGetConnectedState Lib "wininet.dll" (ByRef lpdwFlags As Integer, ByVal dwReserved As Integer) As Integer
 #End Region
     ''' <summary>
     ''' Text in the form of an HTTP User-Agent header that identifies as Internet Explorer 7 on
