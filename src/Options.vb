@@ -2,6 +2,11 @@ Public Class Options
 
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        ' ComboBox1 accepts typed text: nothing is saved until it holds a number of minutes of at least 1.
+        If Not IsNumeric(ComboBox1.Text) OrElse CInt(ComboBox1.Text) < 1 Then
+            MsgBox("Le délai de réactualisation doit être un nombre de minutes supérieur ou égal à 1." & vbCrLf & "Corrigez-le avant de valider les options.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Erreur dans les options")
+            Return
+        End If
 
         ' If the placeholder is still shown, the stored start page is kept.
         If ComboBox2.Text = "Sélectionner une page..." Then ComboBox2.Text = My.Settings.TabControl1_SelectedIndex
@@ -17,8 +22,7 @@ Public Class Options
         If ComboBox2.Text = "Accueil" Then ComboBox2.Text = "10" : ComboBox2.Text = "0"
         My.Settings.TabControl1_SelectedIndex = ComboBox2.Text : My.Settings.Save()
         fenetre1.TabControl1.SelectedIndex = My.Settings.TabControl1_SelectedIndex
-        ' ComboBox1 accepts typed text, so it must hold a whole number of minutes; CInt fails on
-        ' anything else. By then the start page is already saved. Example: 15 becomes 900000 ms.
+        ' Checked above. Example: 15 becomes 900000 ms.
         My.Settings.Interval_Timer = CInt(ComboBox1.Text) * 60000
         My.Settings.Save()
         fenetre1.Timer2.Interval = My.Settings.Interval_Timer

@@ -10,6 +10,13 @@ Public Class FenetreTests
         Return fenetre
     End Function
 
+    ''' <summary>Closes the window and opens a new one as at the next start: with only what was saved.</summary>
+    Private Function Redemarrer(ByVal fenetre As fenetre1) As fenetre1
+        fenetre.Close()
+        GalreVia.My.Settings.Reload()
+        Return Ouvrir()
+    End Function
+
     Private Shared Function Cartes(ByVal fenetre As fenetre1) As PictureBox()
         Return {fenetre.cartemeteo_accueil, fenetre.PictureBox26, fenetre.PictureBox27, fenetre.Webbrowser_image_1, fenetre.Webbrowser_image_2, fenetre.Webbrowser_image_3}
     End Function
@@ -42,11 +49,7 @@ Public Class FenetreTests
         options.OK_Button.PerformClick()
         fenetre.BarreDoutilsToolStripMenuItem.PerformClick()
         fenetre.HorlogeToolStripMenuItem.PerformClick()
-        fenetre.Close()
-        ' As at the next start: only what was saved.
-        GalreVia.My.Settings.Reload()
-
-        fenetre = Ouvrir()
+        fenetre = Redemarrer(fenetre)
         Assert.Equal("Radar impacts de foudre", fenetre.TabControl1.SelectedTab.Text)
         Assert.Equal(300000, fenetre.Timer2.Interval)
         Assert.False(fenetre.Timer2.Enabled)
@@ -55,6 +58,23 @@ Public Class FenetreTests
         Assert.False(fenetre.heure.Visible)
         Assert.False(fenetre.heure_picture.Visible)
         Assert.False(fenetre.HorlogeToolStripMenuItem.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub Un_delai_qui_n_est_pas_un_nombre_de_minutes_est_refuse_avant_tout_enregistrement()
+        Dim fenetre = Ouvrir()
+        fenetre.OptionsAvancéesToolStripMenuItem.PerformClick()
+        Dim options = Forms.Options
+        options.ComboBox2.Text = "Radar impacts de foudre"
+        For Each delai In {"abc", "0"}
+            options.ComboBox1.Text = delai
+            options.OK_Button.PerformClick()
+        Next
+        Assert.Equal(2, Messages.Count)
+        Assert.All(Messages, Sub(message) Assert.StartsWith("Erreur dans les options: Le délai de réactualisation", message))
+        Assert.True(options.Visible)
+        Assert.Equal(0, GalreVia.My.Settings.TabControl1_SelectedIndex)
+        Assert.Equal(900000, fenetre.Timer2.Interval)
     End Sub
 
     <Fact>
