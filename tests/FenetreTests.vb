@@ -78,6 +78,31 @@ Public Class FenetreTests
     End Sub
 
     <Fact>
+    Public Sub Les_parametres_d_usine_retablis_reviennent_dans_les_options_et_au_demarrage_suivant()
+        GalreVia.My.Settings.TabControl1_SelectedIndex = 4
+        GalreVia.My.Settings.Interval_Timer = 300000
+        GalreVia.My.Settings.Timer2_Enabled = False
+        GalreVia.My.Settings.ToolStrip1_Visible = 0
+        GalreVia.My.Settings.heure_Visible = 0
+        GalreVia.My.Settings.heure_picture_Visible = 0
+        Dim fenetre = Ouvrir()
+        ' No menu item calls it: called here as its Click handler would be, with the options dialog closed.
+        GetType(fenetre1).GetMethod("RétablirLesParamétresUsineDeLapplicationToolStripMenuItem_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fenetre, {fenetre, EventArgs.Empty})
+        fenetre.OptionsAvancéesToolStripMenuItem.PerformClick()
+        Dim options = Forms.Options
+        Assert.Equal({"Accueil", "15"}, {options.ComboBox2.Text, options.ComboBox1.Text})
+        Assert.True(options.automatique.Checked)
+        Assert.True(fenetre.ToolStrip1.Visible)
+        Assert.True(fenetre.heure.Visible)
+        fenetre = Redemarrer(fenetre)
+        Assert.Equal("Accueil", fenetre.TabControl1.SelectedTab.Text)
+        Assert.Equal(900000, fenetre.Timer2.Interval)
+        Assert.True(fenetre.Timer2.Enabled)
+        Assert.True(fenetre.BarreDoutilsToolStripMenuItem.Checked AndAlso fenetre.ToolStrip1.Visible)
+        Assert.True(fenetre.HorlogeToolStripMenuItem.Checked AndAlso fenetre.heure.Visible AndAlso fenetre.heure_picture.Visible)
+    End Sub
+
+    <Fact>
     Public Sub L_horloge_affiche_l_heure_et_avance()
         Dim fenetre = Ouvrir()
         Attendre(Function() fenetre.heure.Text <> "15:15:15")
