@@ -81,6 +81,7 @@ Public Class Pocket_pc
         Return ScaledFileSize & " " & Suffix(nMagnitude)
     End Function
     Private Sub Annuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Annuler.Click
+        If Client.IsBusy Then Client.CancelAsync()
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
