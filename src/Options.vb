@@ -20,6 +20,11 @@ Public Class Options
         If ComboBox2.Text = "Images satellites animées FRANCE/EUROPE" Then ComboBox2.Text = "8"
         ' Accueil ends up stored as index 0.
         If ComboBox2.Text = "Accueil" Then ComboBox2.Text = "10" : ComboBox2.Text = "0"
+        ' ComboBox2 accepts typed text too: a name that is not in its list is refused, as nothing is saved yet.
+        If Not IsNumeric(ComboBox2.Text) Then
+            MsgBox("La page d'accueil « " & ComboBox2.Text & " » n'existe pas." & vbCrLf & "Choisissez-la dans la liste avant de valider les options.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Erreur dans les options")
+            Return
+        End If
         My.Settings.TabControl1_SelectedIndex = ComboBox2.Text : My.Settings.Save()
         fenetre1.TabControl1.SelectedIndex = My.Settings.TabControl1_SelectedIndex
         ' Checked above. Example: 15 becomes 900000 ms.

@@ -61,7 +61,7 @@ Public Class FenetreTests
     End Sub
 
     <Fact>
-    Public Sub Un_delai_qui_n_est_pas_un_nombre_de_minutes_est_refuse_avant_tout_enregistrement()
+    Public Sub Un_delai_qui_n_est_pas_un_nombre_de_minutes_ou_une_page_hors_de_la_liste_est_refuse_avant_tout_enregistrement()
         Dim fenetre = Ouvrir()
         fenetre.OptionsAvancéesToolStripMenuItem.PerformClick()
         Dim options = Forms.Options
@@ -70,8 +70,12 @@ Public Class FenetreTests
             options.ComboBox1.Text = delai
             options.OK_Button.PerformClick()
         Next
-        Assert.Equal(2, Messages.Count)
-        Assert.All(Messages, Sub(message) Assert.StartsWith("Erreur dans les options: Le délai de réactualisation", message))
+        options.ComboBox1.Text = "5"
+        options.ComboBox2.Text = "Radar foudre"
+        options.OK_Button.PerformClick()
+        Assert.Equal(3, Messages.Count)
+        Assert.All(Messages.Take(2), Sub(message) Assert.StartsWith("Erreur dans les options: Le délai de réactualisation", message))
+        Assert.StartsWith("Erreur dans les options: La page d'accueil « Radar foudre » n'existe pas.", Messages(2))
         Assert.True(options.Visible)
         Assert.Equal(0, GalreVia.My.Settings.TabControl1_SelectedIndex)
         Assert.Equal(900000, fenetre.Timer2.Interval)
