@@ -2,7 +2,7 @@ Public Class Form2
 
     Private Declare Function InternetGetConnectedState Lib "wininet.dll" (ByRef lpdwFlags As Integer, ByVal dwReserved As Integer) As Integer
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startapplication.Click
+    Private Sub startapplication_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startapplication.Click
         info_chargement.Text = "Chargement en cours" & vbCrLf & "Patientez..."
         'Contrôle internet avant d'essayer un chargement de l'application
         Dim internet_access As Integer = 0 'Contrôle internet
