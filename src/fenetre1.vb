@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class fenetre1
     Inherits System.Windows.Forms.Form

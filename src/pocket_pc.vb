@@ -1,12 +1,10 @@
 Imports System.Net
-Imports System.Reflection.Assembly
 Public Class Pocket_pc
     Private WithEvents Client As New WebClient
     Private Progress As DownloadProgressChangedEventArgs
 
     Private Sub Parcourir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Parcourir.Click
         SaveFileDialog1.FileName = "ZENRETIX_Surveillance_météo_pocket_pc.cab"
-        Dim OpenFileDialog1 As New OpenFileDialog
         If SaveFileDialog1.ShowDialog = DialogResult.OK Then
             enregistrer.Text = SaveFileDialog1.FileName
         End If
@@ -77,7 +75,7 @@ Public Class Pocket_pc
         ' The magnitude is floor(log base 1024). For example, 1536 bytes gives 1 and shows "1.5
         ' Ko". A Long never exceeds magnitude 6, which stays inside Suffix.
         Dim nMagnitude As Integer = If(FileBytes > 0, CInt(Math.Floor(Math.Log(FileBytes, 1024))), 0)
-        Dim ScaledFileSize As String = Format(CDbl(FileBytes / (1024 ^ nMagnitude)), "#." & StrDup(Math.Max(DecimalDigits, 0), "0"))
+        Dim ScaledFileSize As String = Format(FileBytes / (1024 ^ nMagnitude), "#." & StrDup(Math.Max(DecimalDigits, 0), "0"))
         Return ScaledFileSize & " " & Suffix(nMagnitude)
     End Function
     Private Sub Annuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Annuler.Click
