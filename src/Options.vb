@@ -19,7 +19,7 @@ Public Class Options
         If ComboBox2.Text = "Image satellite fixe FRANCE" Then ComboBox2.Text = "7"
         If ComboBox2.Text = "Images satellites animées FRANCE/EUROPE" Then ComboBox2.Text = "8"
         ' Accueil ends up stored as index 0.
-        If ComboBox2.Text = "Accueil" Then ComboBox2.Text = "10" : ComboBox2.Text = "0"
+        If ComboBox2.Text = "Accueil" Then ComboBox2.Text = "0"
         ' ComboBox2 accepts typed text too: a name that is not in its list is refused, as nothing is saved yet.
         If Not IsNumeric(ComboBox2.Text) Then
             MsgBox("La page d'accueil « " & ComboBox2.Text & " » n'existe pas." & vbCrLf & "Choisissez-la dans la liste avant de valider les options.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Erreur dans les options")
