@@ -199,19 +199,19 @@ Partial Class fenetre1
     End Sub
 
     ''' <summary>
-    ''' Integer 1 converts to True. Setting Checked from code does not raise Click, so each menu's
+    ''' Setting Checked from code does not raise Click, so each menu's
     ''' handler is called to apply and save it; the options are stored too, as Options_Load reads them.
     ''' </summary>
     Private Sub RétablirLesParamétresUsineDeLapplicationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Options.ComboBox2.Text = "Accueil"
         Options.ComboBox1.Text = "15"
-        Options.automatique.Checked = 1
+        Options.automatique.Checked = True
         My.Settings.TabControl1_SelectedIndex = 0
         My.Settings.Interval_Timer = 900000
         My.Settings.Timer2_Enabled = True
-        HorlogeToolStripMenuItem.Checked = 1
-        BarreDoutilsToolStripMenuItem.Checked = 1
-        InformationsDaffichagesToolStripMenuItem.Checked = 1
+        HorlogeToolStripMenuItem.Checked = True
+        BarreDoutilsToolStripMenuItem.Checked = True
+        InformationsDaffichagesToolStripMenuItem.Checked = True
         HorlogeToolStripMenuItem_Click(sender, e)
         BarreDoutilsToolStripMenuItem_Click(sender, e)
         InformationsDaffichagesToolStripMenuItem_Click(sender, e)
